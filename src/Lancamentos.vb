@@ -105,7 +105,7 @@ Public Class Lancamentos
         Dim Cmd As New OleDbCommand(StrSQL, Conexao)
         ' Dates and numbers go in as text formatted by the current culture.
         Cmd.Parameters.AddWithValue("@DataVenda", CStr(DataAtual))
-        Cmd.Parameters.AddWithValue("@DataRef", CStr(TxtDataVenc.Value))
+        Cmd.Parameters.AddWithValue("@DataRef", CStr(TxtDataVenc.Value.Date))
         Cmd.Parameters.AddWithValue("@Cliente", TxtCodigo.Text)
         Cmd.Parameters.AddWithValue("@NomeCliente", LblNome.Text)
         Cmd.Parameters.AddWithValue("@Quantidade", CStr(TxtQuantidade.Valor))
@@ -183,7 +183,7 @@ Public Class Lancamentos
         StrSQL = "UPDATE Confia SET Natureza = 'E',DataVenda = ?,DataRef = ?,Cliente = ?,NomeCliente = ?,Quantidade = ?,Descricao = ?,Valor = ?,Controle = 'N' WHERE Sequencia = ?;"
         Dim Cmd As New OleDbCommand(StrSQL, Conexao)
         Cmd.Parameters.AddWithValue("@DataVenda", CStr(DataAtual))
-        Cmd.Parameters.AddWithValue("@DataRef", CStr(TxtDataVenc.Value))
+        Cmd.Parameters.AddWithValue("@DataRef", CStr(TxtDataVenc.Value.Date))
         Cmd.Parameters.AddWithValue("@Cliente", TxtCodigo.Text)
         Cmd.Parameters.AddWithValue("@NomeCliente", LblNome.Text)
         Cmd.Parameters.AddWithValue("@Quantidade", CStr(TxtQuantidade.Valor))
@@ -345,8 +345,10 @@ Public Class Lancamentos
     Private Sub TxtCodigo_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtCodigo.LostFocus
         ' Pads the code to five digits, so "7" becomes "00007". Empty or non-numeric input becomes
         ' "00000", which the Novo and Incluir buttons reject.
-        TxtCodigo.Text = Val(TxtCodigo.Text).ToString("00000")
-        If TxtCodigo.Text <> "00000" Then ListaRegistros()
+        Dim Codigo As String = Val(TxtCodigo.Text).ToString("00000")
+        ' ListaRegistros loads the last entry, whose customer must not replace the code just typed.
+        If Codigo <> "00000" Then ListaRegistros() : LimpaCampos()
+        TxtCodigo.Text = Codigo
     End Sub
 
 End Class

@@ -34,13 +34,18 @@ Public MustInherit Class Tela
         Return T
     End Function
 
-    Protected Sub New()
+    ''' <summary>
+    ''' A new database, and unless told otherwise the program's first start on it, which begins the
+    ''' provisional period that the test then runs in.
+    ''' </summary>
+    Protected Sub New(Optional ByVal PrimeiroInicio As Boolean = True)
         Pasta = Path.Combine(Path.GetTempPath(), "confia-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(Pasta)
         Directory.SetCurrentDirectory(Pasta)
         ConexaoDB.FechaConexao()
         StrReg = ""
         Sql(File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Confia.sql")))
+        If PrimeiroInicio Then NaTela(Sub() Principal().Close())
     End Sub
 
     ''' <summary>Runs SQL on the test's database, as this test's own setup or check.</summary>
@@ -67,8 +72,12 @@ Public MustInherit Class Tela
         Dim Erro As Exception = Nothing
         Using Feito As New ManualResetEventSlim
             Fila.Add(Sub()
+                         ' The tick only posts the watch, so that a reply that opens a window of
+                         ' its own leaves the timer free to answer that window too.
+                         Dim Ancora As New Control
+                         Ancora.CreateControl()
                          Dim Relogio As New System.Windows.Forms.Timer With {.Interval = 50}
-                         AddHandler Relogio.Tick, AddressOf Vigia
+                         AddHandler Relogio.Tick, Sub() Ancora.BeginInvoke(New MethodInvoker(AddressOf Vigia))
                          Relogio.Start()
                          Try
                              Corpo()
@@ -76,8 +85,13 @@ Public MustInherit Class Tela
                              Erro = ex
                          Finally
                              Relogio.Dispose()
+                             Ancora.Dispose()
                              For Each F In Application.OpenForms.Cast(Of Form).ToList()
                                  F.Close()
+                             Next
+                             ' Mono's finalizer of a form left undisposed fails once its fonts are gone.
+                             For Each F In Vistas
+                                 F.Dispose()
                              Next
                              Feito.Set()
                          End Try
@@ -89,7 +103,7 @@ Public MustInherit Class Tela
         Assert.True(Respostas.Count = 0, "Janela esperada que não abriu; mensagens: " & String.Join(" | ", Mensagens))
     End Sub
 
-    Private Sub Vigia(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Vigia()
         For Each F In Application.OpenForms.Cast(Of Form).ToList()
             If Not F.Visible OrElse Not Vistas.Add(F) Then Continue For
             Dim Texto = TryCast(F.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(F), String)
@@ -108,6 +122,62 @@ Public MustInherit Class Tela
     Protected Shared Function Botao(ByVal Resultado As DialogResult) As Action(Of Form)
         Return Sub(F) F.DialogResult = Resultado
     End Function
+
+    ''' <summary>A reply that answers InfoPeriodo with a period.</summary>
+    Protected Shared Function Periodo(ByVal Inicio As Date, ByVal Fim As Date) As Action(Of Form)
+        Return Sub(P As InfoPeriodo)
+                   P.TxtDataInicial.Value = Inicio
+                   P.TxtDataFinal.Value = Fim
+                   P.BtnOk.PerformClick()
+               End Sub
+    End Function
+
+    ''' <summary>A reply that chooses the row of a picker (ListaClientes, ListaProd) whose code is given.</summary>
+    Protected Shared Function Escolhe(ByVal Codigo As String) As Action(Of Form)
+        Return Sub(F)
+                   Dim Lista As ListView = F.Controls("GrdLst")
+                   Lista.Items.Cast(Of ListViewItem).Single(Function(I) I.Text = Codigo).Selected = True
+                   CType(F.Controls("BtnOK"), Button).PerformClick()
+               End Sub
+    End Function
+
+    ''' <summary>Moves the focus as the user's Tab or click does, so that the focus events run.</summary>
+    Protected Shared Sub Foca(ByVal Controle As Control)
+        Controle.Focus()
+        Application.DoEvents()
+    End Sub
+
+    Protected Shared Sub Clica(ByVal Botao As Button)
+        Botao.Focus()
+        Botao.PerformClick()
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>A click on a control that is not a button, such as the pictures used as buttons.</summary>
+    Protected Shared Sub Aciona(ByVal Controle As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Controle, {EventArgs.Empty})
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>A click on a row of a list: it alone is selected.</summary>
+    Protected Shared Sub Seleciona(ByVal Lista As ListView, ByVal Indice As Integer)
+        Lista.SelectedItems.Clear()
+        Lista.Items(Indice).Selected = True
+        Application.DoEvents()
+    End Sub
+
+    Protected Sub Cliente(ByVal Codigo As String, ByVal Nome As String)
+        Sql("INSERT INTO Clientes(Codigo, Nome, Sexo, Contato, Endereco, Bairro, Cidade, UF, CEP, CPF, Inscricao, Fone, Nasc, Info) VALUES (?, ?, 'M', '', '', '', 'LAVRAS', 'MG', '', '', '', '', ?, '')", Codigo, Nome, Date.Today)
+    End Sub
+
+    Protected Sub Produto(ByVal Codigo As String, ByVal Descricao As String, ByVal Preco As Double)
+        Sql("INSERT INTO Produtos(Codigo, Descricao, Unidade, PrecoCompra, PrecoVenda) VALUES (?, ?, 'UN', 0, ?)", Codigo, Descricao, Preco)
+    End Sub
+
+    ''' <summary>A Confia row: a sale (Natureza E) or a payment (P), dated at midnight as the program dates them.</summary>
+    Protected Sub Movimento(ByVal Natureza As String, ByVal Data As Date, ByVal Codigo As String, ByVal Descricao As String, ByVal Valor As Double, Optional ByVal Controle As String = "N")
+        Sql("INSERT INTO Confia(Natureza, DataVenda, DataRef, Cliente, NomeCliente, Quantidade, Descricao, Valor, Controle) VALUES (?, ?, ?, ?, (SELECT Nome FROM Clientes WHERE Codigo = ?), 1, ?, ?, ?)", Natureza, Data, Data, Codigo, Codigo, Descricao, Valor, Controle)
+    End Sub
 
     ''' <summary>Shows the main window as the start does: its Load runs the licence check.</summary>
     Protected Function Principal() As FrmConfia
