@@ -4,6 +4,9 @@ Imports System.Runtime.ExceptionServices
 Imports System.Threading
 Imports Mono.Data.Sqlite
 
+' One program, one working folder and one set of windows: the tests run one after another.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Each test runs in a folder of its own, where the program finds a new database made from
 ''' Confia.sql and no configuration file, on the one thread that owns the program's windows. Each
