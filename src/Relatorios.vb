@@ -91,7 +91,8 @@ Module Relatorios
         XRel.AlturaLinha = 14
 
         'Executa a função SaldoAnterior para trazer o saldo no dia anterior ao período solicitado
-        Saldo = SaldoAnterior(StrRet(0), DateRet(0))
+        ' Later pages carry on the running balance of the page before.
+        If ContReg = 0 Then Saldo = SaldoAnterior(StrRet(0), DateRet(0))
 
         'Imprime o saldo anterior
         XRel.Add("")
@@ -139,7 +140,7 @@ Module Relatorios
             ContReg = ContReg + 1
 
             'Verifica se chegou ao final da página e executa rotina de quebra de página
-            If XRel.LinhaAtual > XRel.AlturaPagina Then
+            If XRel.LinhaAtual > XRel.AlturaPagina AndAlso ContReg < Tab_Ficha.Rows.Count Then
                 ' ContReg was already advanced, so the next PrintPage call starts with the
                 ' following row and opens a new connection.
                 XRel.NovaPagina()

@@ -169,6 +169,14 @@ Public MustInherit Class Tela
         Application.DoEvents()
     End Sub
 
+    ''' <summary>Runs a shell script in the test's folder; its output, or Nothing when it has not ended in a minute.</summary>
+    Protected Function Comando(ByVal Roteiro As String) As String
+        Dim Arquivo = Path.Combine(Pasta, "roteiro.sh"), Saida = Path.Combine(Pasta, "saida.txt")
+        File.WriteAllText(Arquivo, "{" & vbLf & Roteiro & vbLf & "} > '" & Saida & "'" & vbLf)
+        If Shell("sh " & Arquivo, AppWinStyle.Hide, True, 60000) <> 0 Then Return Nothing
+        Return File.ReadAllText(Saida)
+    End Function
+
     Protected Sub Cliente(ByVal Codigo As String, ByVal Nome As String)
         Sql("INSERT INTO Clientes(Codigo, Nome, Sexo, Contato, Endereco, Bairro, Cidade, UF, CEP, CPF, Inscricao, Fone, Nasc, Info) VALUES (?, ?, 'M', '', '', '', 'LAVRAS', 'MG', '', '', '', '', ?, '')", Codigo, Nome, Date.Today)
     End Sub
