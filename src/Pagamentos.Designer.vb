@@ -89,7 +89,7 @@ Partial Class Pagamentos
         Me.LblNome.ForeColor = System.Drawing.Color.White
         Me.LblNome.Location = New System.Drawing.Point(220, 82)
         Me.LblNome.Name = "LblNome"
-        Me.LblNome.Size = New System.Drawing.Size(466, 18)
+        Me.LblNome.Size = New System.Drawing.Size(390, 18)
         Me.LblNome.TabIndex = 52
         Me.LblNome.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
