@@ -50,17 +50,9 @@ Public Class FichaCliente
     ''' as RotinaFichaCliente prints them.
     ''' </summary>
     Private Sub ListaRegistros()
-        Dim Cn As OleDbConnection = AbreConexao()
-        Dim DaCliente As New OleDbDataAdapter("Select * From Clientes Where Codigo = ?;", Cn)
-        DaCliente.SelectCommand.Parameters.AddWithValue("@Codigo", TxtCodigo.Text)
-        Dim DtCliente As New DataTable
-        DaCliente.Fill(DtCliente)
-        If DtCliente.Rows.Count = 0 Then
-            LblNome.Text = "CLIENTE NÃO CADASTRADO"
-        Else
-            LblNome.Text = CStr(DtCliente.Rows(0)("Nome"))
-        End If
+        LblNome.Text = NomeCliente(TxtCodigo.Text)
 
+        Dim Cn As OleDbConnection = AbreConexao()
         Dim Da As New OleDbDataAdapter("Select * From Confia Where Cliente = ? And DataVenda >= ? And DataVenda <= ? ORDER BY DataVenda,Sequencia;", Cn)
         Da.SelectCommand.Parameters.AddWithValue("@Cliente", TxtCodigo.Text)
         Da.SelectCommand.Parameters.AddWithValue("@DataInicial", DateRet(0))

@@ -51,6 +51,18 @@ Module Funcoes
             Return SaldoLocal
         End If
     End Function
+    ''' <summary>
+    ''' The name of the customer with this code, or "CLIENTE NÃO CADASTRADO", which Pagamentos refuses.
+    ''' </summary>
+    Function NomeCliente(ByVal Codigo As String) As String
+        Dim Adaptador As New OleDb.OleDbDataAdapter("Select * From Clientes Where Codigo = ?;", AbreConexao())
+        Adaptador.SelectCommand.Parameters.AddWithValue("@Codigo", Codigo)
+        Dim DtTblCliente As New DataTable
+        Adaptador.Fill(DtTblCliente)
+        FechaConexao()
+        If DtTblCliente.Rows.Count = 0 Then Return "CLIENTE NÃO CADASTRADO"
+        Return CStr(DtTblCliente.Rows(0)("Nome"))
+    End Function
     Public Function Crypt(ByVal S As String) As String
         Dim i As Long
         Dim B1 As Byte

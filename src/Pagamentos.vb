@@ -34,7 +34,7 @@ Public Class Pagamentos
     Private Sub TxtCodigo_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtCodigo.LostFocus
         ' Pads the code to five digits, so "7" becomes "00007", and shows the customer's name.
         TxtCodigo.Text = Val(TxtCodigo.Text).ToString("00000")
-        EditaCliente()
+        LblNome.Text = NomeCliente(TxtCodigo.Text)
     End Sub
 
     Private Sub BtnLocalizar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnLocalizar.Click
@@ -64,24 +64,6 @@ Public Class Pagamentos
         BtnIncluir.Enabled = False
         BtnSalvar.Enabled = False
         BtnExcluir.Enabled = False
-    End Sub
-
-    ''' <summary>
-    ''' Shows the name of the customer whose code is typed, or "CLIENTE NÃO CADASTRADO", which
-    ''' Incluir and Salvar refuse.
-    ''' </summary>
-    Private Sub EditaCliente()
-        Dim Conexao As OleDbConnection = AbreConexao()
-        Dim Adaptador As New OleDbDataAdapter("Select * From Clientes Where Codigo = ?;", Conexao)
-        Adaptador.SelectCommand.Parameters.AddWithValue("@Codigo", TxtCodigo.Text)
-        Dim DtTblCliente As New DataTable
-        Adaptador.Fill(DtTblCliente)
-        If DtTblCliente.Rows.Count = 0 Then
-            LblNome.Text = "CLIENTE NÃO CADASTRADO"
-        Else
-            LblNome.Text = CStr(DtTblCliente.Rows(0)("Nome"))
-        End If
-        FechaConexao()
     End Sub
 
     ''' <summary>
@@ -187,7 +169,7 @@ Public Class Pagamentos
             TxtCodigo.Focus()
             Exit Sub
         End If
-        EditaCliente()
+        LblNome.Text = NomeCliente(TxtCodigo.Text)
         If LblNome.Text = "CLIENTE NÃO CADASTRADO" Then
             TxtCodigo.Focus()
             Exit Sub
@@ -204,7 +186,7 @@ Public Class Pagamentos
     End Sub
 
     Private Sub BtnSalvar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnSalvar.Click
-        EditaCliente()
+        LblNome.Text = NomeCliente(TxtCodigo.Text)
         If LblNome.Text = "CLIENTE NÃO CADASTRADO" Then
             TxtCodigo.Focus()
             Exit Sub

@@ -20,9 +20,7 @@ Public Class FichaClienteTests
                Periodo(Hoje.AddDays(-30), Hoje),
                Sub(F As FichaCliente)
                    TextoPeriodo = F.LblPeriodo.Text
-                   Foca(F.TxtCodigo)
-                   F.TxtCodigo.Text = "1"
-                   Foca(F.GrdLst)
+                   Digita(F.TxtCodigo, "1", F.GrdLst)
                    Nome = F.LblNome.Text
                    Ana = Linhas(F.GrdLst)
                    Clica(F.BtnLocalizar)

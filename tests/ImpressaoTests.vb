@@ -45,9 +45,7 @@ Public Class ImpressaoTests
                End Sub,
                Periodo(Inicio, Fim), Escolhe("00001"), Periodo(Inicio, Fim),
                Sub(F As FichaCliente)
-                   Foca(F.TxtCodigo)
-                   F.TxtCodigo.Text = "1"
-                   Foca(F.GrdLst)
+                   Digita(F.TxtCodigo, "1", F.GrdLst)
                    NaTelaDoVideo = Sem(F.GrdLst.Items.Cast(Of ListViewItem).Select(Function(I) String.Concat(I.SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(S) S.Text))))
                    F.Close()
                End Sub)

@@ -2,13 +2,6 @@
 Public Class LancamentosTests
     Inherits Tela
 
-    ''' <summary>Types a customer's code and leaves the box, as the user's Tab does.</summary>
-    Private Shared Sub DigitaCliente(ByVal L As Lancamentos, ByVal Codigo As String)
-        Foca(L.TxtCodigo)
-        L.TxtCodigo.Text = Codigo
-        Foca(L.BtnNovo)
-    End Sub
-
     <Fact>
     Sub VendasSaoIncluidasAlteradasEExcluidas()
         Cliente("00001", "ANA")
@@ -16,14 +9,14 @@ Public Class LancamentosTests
         Produto("00001", "ARROZ", 24.5)
         NaTela(Sub() Principal().MenuLancamentos.PerformClick(),
                Sub(L As Lancamentos)
-                   DigitaCliente(L, "1")
+                   Digita(L.TxtCodigo, "1", L.BtnNovo)
                    Assert.Equal("ANA", L.LblNome.Text)
                    Clica(L.BtnNovo)
                    L.TxtDescricao.Text = "PÃO"
                    L.TxtValor.Valor = 6.5
                    Clica(L.BtnIncluir)
                    ' A code typed after a sale of another customer stays the one typed.
-                   DigitaCliente(L, "2")
+                   Digita(L.TxtCodigo, "2", L.BtnNovo)
                    Assert.Equal("00002", L.TxtCodigo.Text)
                    Assert.Equal("BIA", L.LblNome.Text)
                    Clica(L.BtnNovo)
@@ -60,15 +53,15 @@ Public Class LancamentosTests
         Cliente("00001", "ANA")
         NaTela(Sub() Principal().MenuLancamentos.PerformClick(),
                Sub(L As Lancamentos)
-                   DigitaCliente(L, "")
+                   Digita(L.TxtCodigo, "", L.BtnNovo)
                    Clica(L.BtnNovo)
-                   DigitaCliente(L, "9")
+                   Digita(L.TxtCodigo, "9", L.BtnNovo)
                    Assert.Equal("CLIENTE NÃO CADASTRADO", L.LblNome.Text)
                    Clica(L.BtnNovo)
                    L.TxtDescricao.Text = "PÃO"
                    L.TxtValor.Valor = 6.5
                    Clica(L.BtnIncluir)
-                   DigitaCliente(L, "1")
+                   Digita(L.TxtCodigo, "1", L.BtnNovo)
                    Clica(L.BtnNovo)
                    Clica(L.BtnIncluir)
                    L.Close()

@@ -2,12 +2,6 @@
 Public Class PagamentosTests
     Inherits Tela
 
-    Private Shared Sub DigitaCliente(ByVal P As Pagamentos, ByVal Codigo As String)
-        Foca(P.TxtCodigo)
-        P.TxtCodigo.Text = Codigo
-        Foca(P.BtnNovo)
-    End Sub
-
     <Fact>
     Sub UmPagamentoIncluidoBaixaOSaldoNaFichaENaoEntraNasContasVencidas()
         Cliente("00001", "ANA")
@@ -21,7 +15,7 @@ Public Class PagamentosTests
                    F.MenuContasVencidas.PerformClick()
                End Sub,
                Sub(P As Pagamentos)
-                   DigitaCliente(P, "1")
+                   Digita(P.TxtCodigo, "1", P.BtnNovo)
                    Assert.Equal("ANA", P.LblNome.Text)
                    Clica(P.BtnNovo)
                    P.TxtDescricao.Text = "DINHEIRO"
@@ -44,9 +38,7 @@ Public Class PagamentosTests
                Escolhe("00002"), Botao(DialogResult.Yes),
                Sub(I As InfoPeriodo) Clica(I.BtnOk),
                Sub(F As FichaCliente)
-                   Foca(F.TxtCodigo)
-                   F.TxtCodigo.Text = "1"
-                   Foca(F.BtnSair)
+                   Digita(F.TxtCodigo, "1", F.BtnSair)
                    Ficha = F.GrdLst.Items(1).SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(S) S.Text).ToArray()
                    F.Close()
                End Sub,
@@ -68,13 +60,13 @@ Public Class PagamentosTests
         NaTela(Sub() Principal().MenuPagamentos.PerformClick(),
                Sub(P As Pagamentos)
                    Clica(P.BtnNovo)
-                   DigitaCliente(P, "9")
+                   Digita(P.TxtCodigo, "9", P.BtnNovo)
                    Assert.Equal("CLIENTE NÃO CADASTRADO", P.LblNome.Text)
                    Clica(P.BtnNovo)
                    P.TxtDescricao.Text = "PIX"
                    P.TxtValor.Valor = 5
                    Clica(P.BtnIncluir)
-                   DigitaCliente(P, "1")
+                   Digita(P.TxtCodigo, "1", P.BtnNovo)
                    Clica(P.BtnNovo)
                    Clica(P.BtnIncluir)
                    P.Close()

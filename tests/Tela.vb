@@ -150,6 +150,13 @@ Public MustInherit Class Tela
         Application.DoEvents()
     End Sub
 
+    ''' <summary>Types into a box and moves on, as the user's Tab does, so that the focus events run.</summary>
+    Protected Shared Sub Digita(ByVal Caixa As Control, ByVal Texto As String, ByVal Proximo As Control)
+        Foca(Caixa)
+        Caixa.Text = Texto
+        Foca(Proximo)
+    End Sub
+
     Protected Shared Sub Clica(ByVal Botao As Button)
         Botao.Focus()
         Botao.PerformClick()
