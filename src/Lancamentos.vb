@@ -223,8 +223,10 @@ Public Class Lancamentos
     End Sub
 
     Private Sub BtnIncluir_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnIncluir.Click
+        ' The name is looked up again for the code in the box, whatever order the focus events came in.
         ' This text must match the one written by EditaCliente, or an unknown customer will get
         ' through.
+        EditaCliente()
         If LblNome.Text = "CLIENTE NÃO CADASTRADO" Then
             TxtCodigo.Focus()
             Exit Sub
@@ -246,6 +248,7 @@ Public Class Lancamentos
     End Sub
 
     Private Sub BtnSalvar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnSalvar.Click
+        EditaCliente()
         If LblNome.Text = "CLIENTE NÃO CADASTRADO" Then
             TxtCodigo.Focus()
             Exit Sub

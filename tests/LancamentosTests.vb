@@ -51,6 +51,8 @@ Public Class LancamentosTests
     <Fact>
     Sub SemCodigoClienteDesconhecidoOuSemDescricaoNadaEIncluido()
         Cliente("00001", "ANA")
+        ' An earlier sale is listed, and the list loads its customer as the focus leaves the code.
+        Movimento("E", Date.Today, "00001", "PÃO", 6.5)
         NaTela(Sub() Principal().MenuLancamentos.PerformClick(),
                Sub(L As Lancamentos)
                    Digita(L.TxtCodigo, "", L.BtnNovo)
@@ -61,6 +63,12 @@ Public Class LancamentosTests
                    L.TxtDescricao.Text = "PÃO"
                    L.TxtValor.Valor = 6.5
                    Clica(L.BtnIncluir)
+                   ' Novo clicked while the focus is still in the code box.
+                   Foca(L.TxtCodigo)
+                   L.TxtCodigo.Text = "9"
+                   L.BtnNovo.PerformClick()
+                   L.TxtDescricao.Text = "LEITE"
+                   Clica(L.BtnIncluir)
                    Digita(L.TxtCodigo, "1", L.BtnNovo)
                    Clica(L.BtnNovo)
                    Clica(L.BtnIncluir)
@@ -68,7 +76,7 @@ Public Class LancamentosTests
                End Sub,
                Botao(DialogResult.OK), Botao(DialogResult.OK))
         Assert.Equal({"Informe o código do cliente!", "Informe a descrição do lançamento!"}, Mensagens)
-        Assert.Equal(0, Sql("SELECT * FROM Confia").Rows.Count)
+        Assert.Equal(1, Sql("SELECT * FROM Confia").Rows.Count)
     End Sub
 
 End Class
