@@ -52,7 +52,7 @@ Module Funcoes
         End If
     End Function
     ''' <summary>
-    ''' The name of the customer with this code, or "CLIENTE NÃO CADASTRADO", which Pagamentos refuses.
+    ''' The name of the customer with this code, or "CLIENTE NÃO CADASTRADO", which Lançamentos and Pagamentos refuse.
     ''' </summary>
     Function NomeCliente(ByVal Codigo As String) As String
         Dim Adaptador As New OleDb.OleDbDataAdapter("Select * From Clientes Where Codigo = ?;", AbreConexao())

@@ -268,18 +268,8 @@ Public Class Lancamentos
     End Sub
 
     Private Sub EditaCliente()
-        Dim Conexao As OleDbConnection = AbreConexao()
-        Dim Adaptador As New OleDbDataAdapter("Select * From Clientes Where Codigo = ?;", Conexao)
-        Adaptador.SelectCommand.Parameters.AddWithValue("@Codigo", TxtCodigo.Text)
-        Dim DtTblCliente As New DataTable
-        Adaptador.Fill(DtTblCliente)
-        If DtTblCliente.Rows.Count = 0 Then
-            LblNome.Text = "CLIENTE NÃO CADASTRADO"
-            TxtCodigo.Focus()
-        Else
-            LblNome.Text = CStr(DtTblCliente.Rows(0)("Nome"))
-        End If
-        FechaConexao()
+        LblNome.Text = NomeCliente(TxtCodigo.Text)
+        If LblNome.Text = "CLIENTE NÃO CADASTRADO" Then TxtCodigo.Focus()
     End Sub
 
     Private Sub GrdLst_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GrdLst.SelectedIndexChanged
