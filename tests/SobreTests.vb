@@ -1,4 +1,4 @@
-''' <summary>Ajuda > Sobre and Ajuda > Manual de instruções.</summary>
+''' <summary>Ajuda > Sobre and Ajuda > Manual de instruções (the manual at the program's path).</summary>
 Public Class SobreTests
     Inherits Tela
 
@@ -9,6 +9,7 @@ Public Class SobreTests
         Dim Pedidos = Path.Combine(Pasta, "pedidos.txt")
         File.WriteAllText(Path.Combine(Pasta, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$1"" >> """ & Pedidos & """" & vbLf)
         Shell("chmod +x """ & Path.Combine(Pasta, "xdg-open") & """", AppWinStyle.Hide, True, 5000)
+        File.WriteAllText("C:\Confia\ManualConfia.pdf", "")
         Dim Caminho = Environment.GetEnvironmentVariable("PATH")
         Environment.SetEnvironmentVariable("PATH", Pasta & ":" & Caminho)
         Dim Versao As String = Nothing, Fundo As Color
@@ -32,7 +33,7 @@ Public Class SobreTests
         End Try
         Assert.Equal("Versão 1.0.01", Versao)
         Assert.Equal(Color.FromArgb(10, 120, 230).ToArgb(), Fundo.ToArgb())
-        Dim Esperados = {"https://www.zenrorio.example", "mailto:suporte@zenrorio.example", "mailto:atendimento@zenrorio.example", "C:\Confia\ManualConfia.pdf"}
+        Dim Esperados = {"https://www.zenrorio.example", "mailto:suporte@zenrorio.example", "mailto:atendimento@zenrorio.example", Path.Combine(Pasta, "C:\Confia\ManualConfia.pdf")}
         For Tentativa = 1 To 50
             If File.Exists(Pedidos) AndAlso File.ReadAllLines(Pedidos).Length = 4 Then Exit For
             Threading.Thread.Sleep(100)
