@@ -2,6 +2,8 @@ Public Class Clientes
 
     Dim AtivaSendKeys As Boolean
     Dim StrSQL As String
+    ' The code that TestaCodigo last looked up.
+    Dim CodigoTestado As String
 
     Private Sub Clientes_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         'Ícone
@@ -88,9 +90,10 @@ Public Class Clientes
     End Sub
 
     Private Sub TxtInfo_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtInfo.KeyPress
-        ' TxtInfo accepts Tab, so focus is moved to BtnIncluir by hand.
+        ' TxtInfo accepts Tab, so focus is moved to BtnIncluir by hand and the Tab is not typed.
         If Asc(e.KeyChar) = 9 Then
             BtnIncluir.Focus()
+            e.Handled = True
         End If
     End Sub
 
@@ -109,10 +112,13 @@ Public Class Clientes
         ' Codes are padded to five digits before lookup so "42" matches "00042"; non-numeric text
         ' becomes "00000".
         TxtCodigo.Text = Val(TxtCodigo.Text).ToString("00000")
+        ' The customer already on the form is not read again, so the edits made to it stay.
+        If LblSequencia.Text <> "" And TxtCodigo.Text = CodigoTestado Then Exit Sub
         TestaCodigo()
     End Sub
 
     Private Sub TestaCodigo()
+        CodigoTestado = TxtCodigo.Text
         Dim Conexao = AbreConexao()
         Dim AbreTabela = New OleDb.OleDbDataAdapter("Select * From Clientes Where Codigo = ?;", Conexao)
         AbreTabela.SelectCommand.Parameters.AddWithValue("@Codigo", TxtCodigo.Text)
@@ -217,6 +223,8 @@ Public Class Clientes
 
     Private Sub TxtNome_GotFocus(sender As Object, e As EventArgs) Handles TxtNome.GotFocus
         TxtCodigo.Text = Val(TxtCodigo.Text).ToString("00000")
+        ' The customer already on the form is not read again, so the edits made to it stay.
+        If LblSequencia.Text <> "" And TxtCodigo.Text = CodigoTestado Then Exit Sub
         TestaCodigo()
     End Sub
 
@@ -304,6 +312,7 @@ Public Class Clientes
         ' vbDefaultButton2 makes No the default answer, so a stray Enter does not delete.
         ExcluirSN = MsgBox("Tem certeza que deseja excluir este item?", vbQuestion + vbDefaultButton2 + vbYesNo)
         If ExcluirSN = vbNo Then
+            FechaConexao()
             Exit Sub
         End If
         StrSQL = "Delete * From Clientes Where Sequencia = ?;"

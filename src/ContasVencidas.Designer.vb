@@ -73,7 +73,7 @@ Partial Class ContasVencidas
         Me.GrdLst.CheckBoxes = True
         Me.GrdLst.FullRowSelect = True
         Me.GrdLst.GridLines = True
-        Me.GrdLst.LabelEdit = True
+        Me.GrdLst.LabelEdit = False
         Me.GrdLst.Location = New System.Drawing.Point(15, 111)
         Me.GrdLst.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.GrdLst.Name = "GrdLst"

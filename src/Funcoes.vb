@@ -48,6 +48,7 @@ Module Funcoes
                     SaldoLocal = SaldoLocal - LinhaDados.Item("Valor")
                 End If
             Next
+            FechaConexao()
             Return SaldoLocal
         End If
     End Function

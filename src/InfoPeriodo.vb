@@ -13,6 +13,8 @@ Public Class InfoPeriodo
 
         TxtDataInicial.Value = DateRef(0)
         TxtDataFinal.Value = DateRef(1)
+        ' Closing the window any way but OK, the title bar's button too, cancels the period.
+        StrRet(0) = "CANCELADO"
     End Sub
 
     Private Sub BtnCancelar_Click(sender As System.Object, e As System.EventArgs) Handles BtnCancelar.Click

@@ -201,7 +201,7 @@ Public Class Lancamentos
         Dim Conexao As OleDbConnection = AbreConexao()
         ' DefaultButton2 makes "No" the default, so pressing Enter does not delete.
         Dim ExcluirItem As MsgBoxResult = MsgBox("Tem certeza que deseja excluir este item?", MsgBoxStyle.Question Or MsgBoxStyle.YesNo Or MsgBoxStyle.DefaultButton2)
-        If ExcluirItem = MsgBoxResult.No Then Exit Sub
+        If ExcluirItem = MsgBoxResult.No Then FechaConexao() : Exit Sub
         StrSQL = "Delete * From Confia Where Sequencia = ?;"
         Dim Cmd As New OleDbCommand(StrSQL, Conexao)
         Cmd.Parameters.AddWithValue("@Sequencia", Val(LblSequencia.Text))

@@ -87,8 +87,8 @@ Public Class NumberBox
 
         Me.Timer1.Enabled = False
         Me.PicCursor.Visible = False
-        ' Leaving the box empty stores 0.
-        If Me.TxtNumber.Text = "" Then
+        ' Leaving the box empty, or with text that is no number such as a lone separator, stores 0.
+        If Not IsNumeric(Me.TxtNumber.Text) Then
             Me.Valor = 0
         Else
             Me.Valor = CDbl(Me.TxtNumber.Text)

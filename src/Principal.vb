@@ -19,7 +19,7 @@ Module Principal
     Public Sub RegStr(ByRef Reg As String, ByVal Nome As String, ByVal S As String)
         Dim P, PF As Integer
         Dim Str As String
-        P = InStr(Reg, "#!" & Nome)
+        P = InStr(Reg, "#!" & Nome & "#@")
         If P = 0 Then
             Reg = Reg + "#!" & Nome & "#@" & S & "#$"
         Else
@@ -34,8 +34,9 @@ Module Principal
     Public Function LeRegStr(ByVal Reg As String, ByVal Nome As String) As String
         Dim P, PI As Integer
 
-        ' An absent name returns "", the same as a stored empty value.
-        P = InStr(Reg, "#!" & Nome)
+        ' An absent name returns "", the same as a stored empty value. The "#@" after the name keeps
+        ' a longer name that starts with it from being taken for it.
+        P = InStr(Reg, "#!" & Nome & "#@")
         If P = 0 Then
             Return ""
         End If

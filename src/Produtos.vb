@@ -165,7 +165,7 @@ Public Class Produtos
     Private Sub ExcluiRegistro()
         Dim Cn As OleDbConnection = AbreConexao()
         ' DefaultButton2 makes No the default answer.
-        Dim Resp As MsgBoxResult = MsgBox("Tem certeza que deseja excluir este item?", MsgBoxStyle.DefaultButton2 Or MsgBoxStyle.Question Or vbYesNo) : If Resp = vbNo Then Exit Sub
+        Dim Resp As MsgBoxResult = MsgBox("Tem certeza que deseja excluir este item?", MsgBoxStyle.DefaultButton2 Or MsgBoxStyle.Question Or vbYesNo) : If Resp = vbNo Then FechaConexao() : Exit Sub
         StrSQL = "Delete * From Produtos Where Sequencia = ?;"
         Dim Cmd As New OleDbCommand(StrSQL, Cn)
         Cmd.Parameters.AddWithValue("?", Val(LblSequencia.Text))

@@ -261,6 +261,7 @@ Module Relatorios
         'Verifica se existe lançamentos na tabela
         If Tab_Ficha.Rows.Count = 0 Then
             MsgBox("Nenhum registro encontrado!", MsgBoxStyle.Critical)
+            ConexaoDB.FechaConexao()
             Exit Sub
         End If
 

@@ -96,6 +96,7 @@ Public Class XRel
             ex.Graphics.DrawImage(Foto, Coluna, Linha)
             LinhaAtual = LinhaAtual + Foto.Height
         End If
+        Foto.Dispose()
 
     End Sub
 
@@ -146,6 +147,8 @@ Public Class XRel
 
         'Avança o número da coluna
         ColunaAtual = ColunaAtual + 1
+        Fonte.Dispose()
+        FonteNegrito.Dispose()
 
     End Sub
 
@@ -160,6 +163,7 @@ Public Class XRel
             LinhaAtual = LinhaAtual + V
             Dim canetano As New Pen(Color.Black)
             ex.Graphics.DrawLine(canetano, MargemEsq, LinhaAtual, MargemDir, LinhaAtual)
+            canetano.Dispose()
             LinhaAtual = LinhaAtual + V
         End If
 

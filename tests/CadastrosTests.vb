@@ -19,6 +19,9 @@ Public Class CadastrosTests
                    Clica(C.BtnIncluir)
                    Seleciona(C.GrdLst, 0)
                    Assert.Equal("ANA", C.TxtNome.Text)
+                   ' Going back to the name keeps what was changed meanwhile.
+                   C.TxtCidade.Text = "PERDÕES"
+                   Foca(C.TxtNome)
                    C.TxtNome.Text = "ANA MARIA"
                    Clica(C.BtnSalvar)
                    Seleciona(C.GrdLst, 1)
@@ -28,7 +31,7 @@ Public Class CadastrosTests
                Botao(DialogResult.OK), Botao(DialogResult.Yes))
         Assert.Equal({"Registro salvo com sucesso!", "Tem certeza que deseja excluir este item?"}, Mensagens)
         Dim Linhas = Sql("SELECT Codigo, Nome, Cidade FROM Clientes").Rows
-        Assert.Equal({"00001", "ANA MARIA", "LAVRAS"}, Linhas.Cast(Of DataRow).Single().ItemArray)
+        Assert.Equal({"00001", "ANA MARIA", "PERDÕES"}, Linhas.Cast(Of DataRow).Single().ItemArray)
 
         ' After a restart the form lists it again.
         ConexaoDB.FechaConexao()

@@ -67,4 +67,12 @@ Public Class ConfiguracoesTests
         Assert.Equal("215215251", LeRegStr(File.ReadAllText("C:\Confia\Confia.cfg"), "CorFundo"))
     End Sub
 
+    <Fact>
+    Sub UmNomeQueComecaOutroJaGuardadoTemEntradaPropria()
+        Dim Reg = "#!CorFundo#@010120230#$"
+        RegStr(Reg, "Cor", "1")
+        Assert.Equal("#!CorFundo#@010120230#$#!Cor#@1#$", Reg)
+        Assert.Equal("1", LeRegStr(Reg, "Cor"))
+    End Sub
+
 End Class

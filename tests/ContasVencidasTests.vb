@@ -18,6 +18,8 @@ Public Class ContasVencidasTests
                    Dim F = Principal()
                    F.MenuLancamentos.PerformClick()
                    F.MenuContasVencidas.PerformClick()
+                   ' The period window closed by its title bar opens no list.
+                   F.MenuContasVencidas.PerformClick()
                End Sub,
                Sub(L As Lancamentos)
                    ' Due on the period's last day, picked in the calendar at the time of day.
@@ -32,12 +34,18 @@ Public Class ContasVencidasTests
                Sub(P As InfoPeriodo) Clica(P.BtnOk),
                Sub(C As ContasVencidas)
                    Lista = Linhas(C.GrdLst)
+                   ' A second click on a row's sequence and typing another: the ticked row is still the one settled.
+                   Foca(C.GrdLst)
+                   C.GrdLst.Items(1).BeginEdit()
+                   C.ActiveControl.Text = Lista(0)(0)
+                   Foca(C.BtnBaixar)
                    C.GrdLst.Items(1).Checked = True
                    Clica(C.BtnBaixar)
                    Depois = Linhas(C.GrdLst)
                    C.Close()
                End Sub,
-               Botao(DialogResult.Yes))
+               Botao(DialogResult.Yes),
+               Sub(P As InfoPeriodo) P.Close())
         Assert.Equal({"NO PRIMEIRO DIA", "NO PERIODO", "NO ULTIMO DIA", Nothing, "TOTAL DE CONTAS VENCIDAS NO PERÍODO"}, Lista.Select(Function(L) L.ElementAtOrDefault(3)))
         Assert.Equal({Hoje.AddDays(5).ToString("dd/MM/yyyy"), "00001 - ANA", "10,00"}, Lista(1).Skip(1).Where(Function(T, I) I <> 2))
         Assert.Equal("35,00", Lista(4)(4))

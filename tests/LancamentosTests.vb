@@ -13,6 +13,10 @@ Public Class LancamentosTests
                    Assert.Equal("ANA", L.LblNome.Text)
                    Clica(L.BtnNovo)
                    L.TxtDescricao.Text = "PÃO"
+                   ' A lone separator left in a number box is no number, and stores 0.
+                   L.TxtValor.Valor = 3
+                   Digita(L.TxtValor.TxtNumber, ",", L.TxtDescricao)
+                   Assert.Equal(0.0, L.TxtValor.Valor)
                    L.TxtValor.Valor = 6.5
                    Clica(L.BtnIncluir)
                    ' A code typed after a sale of another customer stays the one typed.

@@ -82,11 +82,15 @@ Public MustInherit Class Tela
                          Dim Relogio As New System.Windows.Forms.Timer With {.Interval = 50}
                          AddHandler Relogio.Tick, Sub() Ancora.BeginInvoke(New MethodInvoker(AddressOf Vigia))
                          Relogio.Start()
+                         ' An exception that the program leaves to the message loop fails the test.
+                         Dim Excecao As New ThreadExceptionEventHandler(Sub(o, ev) Erro = If(Erro, ev.Exception))
+                         AddHandler Application.ThreadException, Excecao
                          Try
                              Corpo()
                          Catch ex As Exception
                              Erro = ex
                          Finally
+                             RemoveHandler Application.ThreadException, Excecao
                              Relogio.Dispose()
                              Ancora.Dispose()
                              For Each F In Application.OpenForms.Cast(Of Form).ToList()
