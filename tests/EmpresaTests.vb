@@ -6,15 +6,7 @@ Public Class EmpresaTests
     Sub OsDadosSalvosVoltamAposReiniciarEALicencaNaoMuda()
         Dim Licenca = Sql("SELECT Registro, Aux FROM Empresa").Rows(0).ItemArray
         NaTela(Sub() Principal().MenuCadEmp.PerformClick(),
-               Sub(E As Empresa)
-                   E.TxtNome.Text = "MERCEARIA BOA VISTA"
-                   E.TxtEndereco.Text = "RUA DIREITA, 10"
-                   E.TxtCidade.Text = "LAVRAS"
-                   E.TxtUF.Text = "MG"
-                   E.TxtFone.Text = "(35) 3821-0000"
-                   Clica(E.BtnSalvar)
-                   E.Close()
-               End Sub,
+               SalvaEmpresa(),
                Botao(DialogResult.OK))
         Assert.Equal({"Registro salvo com sucesso!"}, Mensagens)
         ConexaoDB.FechaConexao()

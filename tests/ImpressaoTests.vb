@@ -69,15 +69,7 @@ Public Class ImpressaoTests
                    F.MenuCadEmp.PerformClick()
                    F.MenuFichaImp.PerformClick()
                End Sub,
-               Sub(E As Empresa)
-                   E.TxtNome.Text = "MERCEARIA BOA VISTA"
-                   E.TxtEndereco.Text = "RUA DIREITA, 10"
-                   E.TxtCidade.Text = "LAVRAS"
-                   E.TxtUF.Text = "MG"
-                   E.TxtFone.Text = "(35) 3821-0000"
-                   Clica(E.BtnSalvar)
-                   E.Close()
-               End Sub,
+               SalvaEmpresa(),
                Botao(DialogResult.OK), Periodo(Inicio, Fim), Escolhe("00001"))
         Assert.Equal(Sem({"MERCEARIA BOA VISTA", "RUA DIREITA, 10 - LAVRAS (MG)", "FONE: (35) 3821-0000",
                           "CLIENTE: 00001 - ANA", "Período: " & D(Inicio) & " a " & D(Fim),

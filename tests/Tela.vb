@@ -139,6 +139,19 @@ Public MustInherit Class Tela
                End Sub
     End Function
 
+    ''' <summary>A reply that fills Cadastro da empresa with a shop's data and saves it.</summary>
+    Protected Shared Function SalvaEmpresa() As Action(Of Form)
+        Return Sub(E As Empresa)
+                   E.TxtNome.Text = "MERCEARIA BOA VISTA"
+                   E.TxtEndereco.Text = "RUA DIREITA, 10"
+                   E.TxtCidade.Text = "LAVRAS"
+                   E.TxtUF.Text = "MG"
+                   E.TxtFone.Text = "(35) 3821-0000"
+                   Clica(E.BtnSalvar)
+                   E.Close()
+               End Sub
+    End Function
+
     ''' <summary>A reply that chooses the row of a picker (ListaClientes, ListaProd) whose code is given.</summary>
     Protected Shared Function Escolhe(ByVal Codigo As String) As Action(Of Form)
         Return Sub(F)
