@@ -79,10 +79,10 @@ Public Class Lancamentos
         Dim TestaCod As New OleDbDataAdapter("Select * From Confia Where Sequencia = ?;", Conexao)
         ' LblSequencia holds the padded text, for example "00012", and Val turns it back into 12.
         TestaCod.SelectCommand.Parameters.AddWithValue("@Sequencia", Val(LblSequencia.Text))
-        Dim DtTblCliente As New DataTable
-        TestaCod.Fill(DtTblCliente)
+        Dim DtTblLancamento As New DataTable
+        TestaCod.Fill(DtTblLancamento)
         ' No row with this Sequencia means the form is on a new entry, so only Incluir is enabled.
-        If DtTblCliente.Rows.Count = 0 Then
+        If DtTblLancamento.Rows.Count = 0 Then
             BtnIncluir.Enabled = True
             BtnSalvar.Enabled = False
             BtnExcluir.Enabled = False
@@ -120,15 +120,15 @@ Public Class Lancamentos
         Dim Conexao As OleDbConnection = AbreConexao()
         ' Only entries with Natureza 'E' are listed, which is the value every insert and update
         ' writes.
-        Dim TestaCod As New OleDbDataAdapter("Select * From Confia Where Natureza = 'E' Order by Sequencia;", Conexao)
-        Dim DtTblCliente As New DataTable
-        TestaCod.Fill(DtTblCliente)
+        Dim Adaptador As New OleDbDataAdapter("Select * From Confia Where Natureza = 'E' Order by Sequencia;", Conexao)
+        Dim DtTblLancamento As New DataTable
+        Adaptador.Fill(DtTblLancamento)
         GrdLst.Items.Clear()
-        If DtTblCliente.Rows.Count = 0 Then
+        If DtTblLancamento.Rows.Count = 0 Then
             FechaConexao()
             Exit Sub
         Else
-            For Each Lendo As DataRow In DtTblCliente.Rows
+            For Each Lendo As DataRow In DtTblLancamento.Rows
                 Dim Lista As New ListViewItem
                 ' The padded Sequencia shown here is copied into LblSequencia when the row is
                 ' selected.
@@ -209,7 +209,7 @@ Public Class Lancamentos
         ListaRegistros()
     End Sub
 
-    Private Sub TxtInfo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtDescricao.KeyPress
+    Private Sub TxtDescricao_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtDescricao.KeyPress
         ' TxtDescricao accepts Tab as input, so focus is moved here to TxtValor by hand.
         If Asc(e.KeyChar) = 9 Then
             TxtValor.Focus()
@@ -301,8 +301,8 @@ Public Class Lancamentos
     End Sub
 
     Private Sub ChamaListaProd()
-        Dim ListarCliente As New ListaProd
-        ListarCliente.ShowDialog(Me)
+        Dim ListarProduto As New ListaProd
+        ListarProduto.ShowDialog(Me)
         ' An empty StrRet(0) means the list was closed without a choice, and the fields are left
         ' unchanged.
         If StrRet(0) = "" Then
