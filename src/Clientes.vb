@@ -76,7 +76,7 @@ Public Class Clientes
     Private Sub Clientes_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Me.KeyPress
         ' KeyPreview lets the form see Enter first and turn it into Tab, so Enter moves through
         ' the fields.
-        If Asc(e.KeyChar) = 13 And AtivaSendKeys Then
+        If Asc(e.KeyChar) = Keys.Enter And AtivaSendKeys Then
             SendKeys.Send("{TAB}")
             e.Handled = True
         End If
@@ -91,7 +91,7 @@ Public Class Clientes
 
     Private Sub TxtInfo_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtInfo.KeyPress
         ' TxtInfo accepts Tab, so focus is moved to BtnIncluir by hand and the Tab is not typed.
-        If Asc(e.KeyChar) = 9 Then
+        If Asc(e.KeyChar) = Keys.Tab Then
             BtnIncluir.Focus()
             e.Handled = True
         End If

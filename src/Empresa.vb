@@ -64,7 +64,7 @@ Public Class Empresa
 
     Private Sub Empresa_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Me.KeyPress
         ' KeyPreview lets the form turn Enter into Tab, so Enter moves through the fields.
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             SendKeys.Send("{TAB}")
             e.Handled = True
         End If

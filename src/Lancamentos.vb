@@ -211,7 +211,7 @@ Public Class Lancamentos
 
     Private Sub TxtDescricao_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtDescricao.KeyPress
         ' TxtDescricao accepts Tab as input, so focus is moved here to TxtValor by hand.
-        If Asc(e.KeyChar) = 9 Then
+        If Asc(e.KeyChar) = Keys.Tab Then
             TxtValor.Focus()
         End If
     End Sub
@@ -219,7 +219,7 @@ Public Class Lancamentos
     Private Sub Lancamentos_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
         ' KeyPreview is on, so Enter anywhere on the form moves to the next field. Handling it
         ' stops the multiline-style boxes from taking the Enter themselves.
-        If Asc(e.KeyChar) = 13 Then SendKeys.Send("{TAB}") : e.Handled = True
+        If Asc(e.KeyChar) = Keys.Enter Then SendKeys.Send("{TAB}") : e.Handled = True
     End Sub
 
     Private Sub BtnIncluir_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnIncluir.Click

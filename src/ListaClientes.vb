@@ -60,7 +60,7 @@ Public Class ListaClientes
 
     Private Sub ListaClientes_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Me.KeyPress
         ' Enter on the list chooses the selected row; elsewhere it moves to the next field.
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             If GrdLst.Focused Then Escolhe() Else SendKeys.Send("{TAB}")
             e.Handled = True
         End If

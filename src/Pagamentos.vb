@@ -160,7 +160,7 @@ Public Class Pagamentos
 
     Private Sub Pagamentos_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
         ' KeyPreview is on, so Enter anywhere on the form moves to the next field.
-        If Asc(e.KeyChar) = 13 Then SendKeys.Send("{TAB}") : e.Handled = True
+        If Asc(e.KeyChar) = Keys.Enter Then SendKeys.Send("{TAB}") : e.Handled = True
     End Sub
 
     Private Sub BtnIncluir_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnIncluir.Click
