@@ -41,7 +41,7 @@ Public Class Registro
 
     'Load do formulário
     Private Sub Registro_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim Rout, Verd, Az As Integer
+        Dim Vermelho, Verde, Azul As Integer
 
         'Define o Ícone para o formulário
         Me.Icon = FrmConfia.Icon
@@ -50,10 +50,10 @@ Public Class Registro
         If LeString("CorFundo") <> "" Then
             ' CorFundo holds three-digit channels, e.g. "255128000" gives red 255, green 128, blue
             ' 0. A non-numeric part reads as 0.
-            Rout = Val(Mid(LeString("CorFundo"), 1, 3))
-            Verd = Val(Mid(LeString("CorFundo"), 4, 3))
-            Az = Val(Mid(LeString("CorFundo"), 7, 3))
-            Me.BackColor = Color.FromArgb(Rout, Verd, Az)
+            Vermelho = Val(Mid(LeString("CorFundo"), 1, 3))
+            Verde = Val(Mid(LeString("CorFundo"), 4, 3))
+            Azul = Val(Mid(LeString("CorFundo"), 7, 3))
+            Me.BackColor = Color.FromArgb(Vermelho, Verde, Azul)
         End If
     End Sub
 

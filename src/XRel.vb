@@ -131,15 +131,15 @@ Public Class XRel
         If UCase(AlignCol(ColunaAtual)) = "CEN" Then Ajuste = (CompCol(ColunaAtual) - Largura) / 2
         If UCase(AlignCol(ColunaAtual)) = "DIR" Then Ajuste = CompCol(ColunaAtual) - Largura
 
-        Dim PosX As New System.Drawing.PointF
-        PosX.X = PosCol + Ajuste  'Posição no eixo x em pixels
-        PosX.Y = LinhaAtual    'Posição no eixo y em pixels
+        Dim Posicao As New System.Drawing.PointF
+        Posicao.X = PosCol + Ajuste  'Posição no eixo x em pixels
+        Posicao.Y = LinhaAtual    'Posição no eixo y em pixels
 
         'Escreve a string na posição correspondente da coluna atual do papel
         If Not Negrito Then
-            ex.Graphics.DrawString(Texto, Fonte, System.Drawing.Brushes.Black, PosX)
+            ex.Graphics.DrawString(Texto, Fonte, System.Drawing.Brushes.Black, Posicao)
         Else
-            ex.Graphics.DrawString(Texto, FonteNegrito, System.Drawing.Brushes.Black, PosX)
+            ex.Graphics.DrawString(Texto, FonteNegrito, System.Drawing.Brushes.Black, Posicao)
         End If
 
         'Avança a posição da coluna
@@ -161,9 +161,9 @@ Public Class XRel
             ' in all.
             Dim V As Integer = AlturaLinha / 2
             LinhaAtual = LinhaAtual + V
-            Dim canetano As New Pen(Color.Black)
-            ex.Graphics.DrawLine(canetano, MargemEsq, LinhaAtual, MargemDir, LinhaAtual)
-            canetano.Dispose()
+            Dim Caneta As New Pen(Color.Black)
+            ex.Graphics.DrawLine(Caneta, MargemEsq, LinhaAtual, MargemDir, LinhaAtual)
+            Caneta.Dispose()
             LinhaAtual = LinhaAtual + V
         End If
 
