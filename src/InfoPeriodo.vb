@@ -4,10 +4,10 @@ Public Class InfoPeriodo
 
         ' CorFundo holds three 3-digit fields: "197223228" gives 197, 223, 228. Each must stay
         ' 0–255 or FromArgb throws.
-        If leString("CorFundo") <> "" Then
-            Dim R As Integer = Val(Mid(leString("CorFundo"), 1, 3))
-            Dim G As Integer = Val(Mid(leString("CorFundo"), 4, 3))
-            Dim B As Integer = Val(Mid(leString("CorFundo"), 7, 3))
+        If LeString("CorFundo") <> "" Then
+            Dim R As Integer = Val(Mid(LeString("CorFundo"), 1, 3))
+            Dim G As Integer = Val(Mid(LeString("CorFundo"), 4, 3))
+            Dim B As Integer = Val(Mid(LeString("CorFundo"), 7, 3))
             BackColor = Color.FromArgb(R, G, B)
         End If
 

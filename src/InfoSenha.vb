@@ -3,10 +3,10 @@ Public Class InfoSenha
     Private Sub InfoSenha_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Icon = FrmConfia.Icon
 
-        If leString("CorFundo") <> "" Then
-            Dim R As Integer = Val(Mid(leString("CorFundo"), 1, 3))
-            Dim G As Integer = Val(Mid(leString("CorFundo"), 4, 3))
-            Dim B As Integer = Val(Mid(leString("CorFundo"), 7, 3))
+        If LeString("CorFundo") <> "" Then
+            Dim R As Integer = Val(Mid(LeString("CorFundo"), 1, 3))
+            Dim G As Integer = Val(Mid(LeString("CorFundo"), 4, 3))
+            Dim B As Integer = Val(Mid(LeString("CorFundo"), 7, 3))
             BackColor = Color.FromArgb(R, G, B)
         End If
 
