@@ -100,19 +100,17 @@ Public Class ContasVencidas
 
     Private Sub BtnBaixar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnBaixar.Click
         Dim Seq As String
-        Dim Flag As Boolean
-        Dim LstItemCabec As ListViewItem
+        Dim ItemLista As ListViewItem
 
         If MsgBox("Tem certeza que deseja baixar os itens selecionados?", vbQuestion + vbYesNo) = vbNo Then Exit Sub
 
-        For Each LstItemCabec In GrdLst.Items
+        For Each ItemLista In GrdLst.Items
             ' This is the sequence as shown in the grid, zero-padded to five digits, so 42 is sent
             ' as "00042".
-            Seq = LstItemCabec.SubItems(0).Text
-            Flag = LstItemCabec.Checked
+            Seq = ItemLista.SubItems(0).Text
             ' The blank and total rows have an empty first column, so this test keeps them out of
             ' the update even when they are ticked.
-            If Seq <> "" And Flag = True Then
+            If Seq <> "" And ItemLista.Checked Then
                 BaixaRegistro(Seq)
             End If
         Next
