@@ -344,6 +344,7 @@ Public Class Clientes
     Private Sub BtnLocalizar_Click(sender As Object, e As EventArgs) Handles BtnLocalizar.Click
         Dim FrmListaCli = New ListaClientes
         FrmListaCli.ShowDialog(Me)
+        FrmListaCli.Dispose()
         ' A lookup runs only when the dialog left a non-empty first value in StrRet.
         If StrRet(0) <> "" Then
             TxtCodigo.Text = Val(StrRet(0)).ToString("00000")

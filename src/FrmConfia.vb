@@ -159,11 +159,13 @@ Public Class FrmConfia
     Private Sub MenuCadEmp_Click(sender As Object, e As EventArgs) Handles MenuCadEmp.Click
         Dim FrmEmp As New Empresa
         FrmEmp.ShowDialog(Me)
+        FrmEmp.Dispose()
     End Sub
 
     Private Sub MenuCadCli_Click(sender As Object, e As EventArgs) Handles MenuCadCli.Click
         Dim FrmClientes As New Clientes
         FrmClientes.ShowDialog(Me)
+        FrmClientes.Dispose()
     End Sub
 
     Private Sub PicCadCli_Click(sender As Object, e As EventArgs) Handles PicCadCli.Click
@@ -177,6 +179,7 @@ Public Class FrmConfia
     Private Sub MenuLancamentos_Click(sender As Object, e As EventArgs) Handles MenuLancamentos.Click
         Dim FrmLanc As New Lancamentos
         FrmLanc.ShowDialog(Me)
+        FrmLanc.Dispose()
     End Sub
 
     Private Sub PicLancamentos_Click(sender As Object, e As EventArgs) Handles PicLancamentos.Click
@@ -190,6 +193,7 @@ Public Class FrmConfia
     Private Sub MenuPagamentos_Click(sender As Object, e As EventArgs) Handles MenuPagamentos.Click
         Dim FrmPag As New Pagamentos
         FrmPag.ShowDialog(Me)
+        FrmPag.Dispose()
     End Sub
 
     Private Sub PicPagamentos_Click(sender As Object, e As EventArgs) Handles PicPagamentos.Click
@@ -207,9 +211,11 @@ Public Class FrmConfia
         DateRef(0) = Date.Now.Date
         DateRef(1) = DateAdd(DateInterval.Month, 1, Date.Now.Date)
         FrmPeriodo.ShowDialog(Me)
+        FrmPeriodo.Dispose()
         If StrRet(0) = "CANCELADO" Then Return
         Dim FrmVencidos As New ContasVencidas
         FrmVencidos.ShowDialog(Me)
+        FrmVencidos.Dispose()
 
     End Sub
 
@@ -227,9 +233,11 @@ Public Class FrmConfia
         DateRef(0) = DateAdd(DateInterval.Month, -1, Date.Now.Date)
         DateRef(1) = Date.Now.Date
         FrmPeriodo.ShowDialog(Me)
+        FrmPeriodo.Dispose()
         If StrRet(0) = "CANCELADO" Then Return
         Dim FrmContasCliente As New FichaCliente
         FrmContasCliente.ShowDialog(Me)
+        FrmContasCliente.Dispose()
 
     End Sub
 
@@ -246,9 +254,11 @@ Public Class FrmConfia
         DateRef(0) = DateAdd(DateInterval.Month, -1, Date.Now.Date)
         DateRef(1) = Date.Now.Date
         FrmPeriodo.ShowDialog(Me)
+        FrmPeriodo.Dispose()
         If StrRet(0) = "CANCELADO" Then Return
         Dim FrmLista As New ListaClientes
         FrmLista.ShowDialog(Me)
+        FrmLista.Dispose()
         ' An empty TipoImp or "01" prints CUPOM, and any other value prints FICHACLIENTE. Printing
         ' happens after ListaClientes closes.
         If LeString("TipoImp") = "" Or LeString("TipoImp") = "01" Then
@@ -281,6 +291,7 @@ Public Class FrmConfia
     Private Sub MenuRegistrar_Click(sender As Object, e As EventArgs) Handles MenuRegistrar.Click
         Dim FrmRegistro As New Registro
         FrmRegistro.ShowDialog(Me)
+        FrmRegistro.Dispose()
     End Sub
 
     Private Sub MenuManual_Click(sender As Object, e As EventArgs) Handles MenuManual.Click
@@ -291,11 +302,13 @@ Public Class FrmConfia
     Private Sub MenuSobre_Click(sender As Object, e As EventArgs) Handles MenuSobre.Click
         Dim FrmSobre As New Sobre
         FrmSobre.ShowDialog(Me)
+        FrmSobre.Dispose()
     End Sub
 
     Private Sub MenuConfig_Click(sender As Object, e As EventArgs) Handles MenuConfig.Click
         Dim FrmConfig As New Configuracoes
         FrmConfig.ShowDialog(Me)
+        FrmConfig.Dispose()
         If LeString("CorFundo") <> "" Then                             '===============================Leio opção cor de fundo=====================================
             R = Val(Mid(LeString("CorFundo"), 1, 3))                       'Pega primeiros 3 algarismos para Vermelho
             G = Val(Mid(LeString("CorFundo"), 4, 3))                       'Pega os 3 algarismos do meio para o Verde
@@ -319,6 +332,7 @@ Public Class FrmConfia
     Private Sub MenuCadPro_Click(sender As Object, e As EventArgs) Handles MenuCadPro.Click
         Dim FrmProdutos As New Produtos
         FrmProdutos.ShowDialog(Me)
+        FrmProdutos.Dispose()
     End Sub
 
     Private Sub PicCadPro_Click(sender As Object, e As EventArgs) Handles PicCadPro.Click

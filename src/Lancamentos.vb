@@ -54,6 +54,7 @@ Public Class Lancamentos
     Private Sub BtnLocalizar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnLocalizar.Click
         Dim ListarCliente As New ListaClientes
         ListarCliente.ShowDialog(Me)
+        ListarCliente.Dispose()
         If StrRet(0) = "" Then
             Exit Sub
         Else
@@ -303,6 +304,7 @@ Public Class Lancamentos
     Private Sub ChamaListaProd()
         Dim ListarProduto As New ListaProd
         ListarProduto.ShowDialog(Me)
+        ListarProduto.Dispose()
         ' An empty StrRet(0) means the list was closed without a choice, and the fields are left
         ' unchanged.
         If StrRet(0) = "" Then

@@ -40,6 +40,7 @@ Public Class Pagamentos
     Private Sub BtnLocalizar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnLocalizar.Click
         Dim ListarCliente As New ListaClientes
         ListarCliente.ShowDialog(Me)
+        ListarCliente.Dispose()
         If StrRet(0) = "" Then Exit Sub
         TxtCodigo.Text = Val(StrRet(0)).ToString("00000")
         LblNome.Text = StrRet(1)

@@ -180,6 +180,7 @@ Public Class Produtos
 
     Private Sub BtnLocalizar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnLocalizar.Click
         Dim P As New ListaProd : P.ShowDialog(Me)
+        P.Dispose()
         ' An empty StrRet(0) after the dialog leaves the form unchanged.
         If StrRet(0) <> "" Then TxtCodigo.Text = Val(StrRet(0)).ToString("00000") : TestaCodigo()
     End Sub

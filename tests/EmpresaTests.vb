@@ -11,8 +11,14 @@ Public Class EmpresaTests
         Assert.Equal({"Registro salvo com sucesso!"}, Mensagens)
         ConexaoDB.FechaConexao()
         Dim Lidos As String() = Nothing
-        NaTela(Sub() Principal().MenuCadEmp.PerformClick(),
+        Dim Janela As Empresa = Nothing
+        NaTela(Sub()
+                   Principal().MenuCadEmp.PerformClick()
+                   ' A window closed and left to Mono's finalizer ends the program.
+                   Assert.True(Janela.IsDisposed)
+               End Sub,
                Sub(E As Empresa)
+                   Janela = E
                    Lidos = {E.TxtNome.Text, E.TxtEndereco.Text, E.TxtCidade.Text, E.TxtUF.Text, E.TxtFone.Text}
                    E.Close()
                End Sub)

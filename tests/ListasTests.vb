@@ -8,6 +8,7 @@ Public Class ListasTests
         Cliente("00002", "BIA")
         Produto("00001", "ARROZ", 24.5)
         Produto("00002", "FEIJAO", 8)
+        Dim Escolhida As ListaClientes = Nothing
         NaTela(Sub()
                    Dim F = Principal()
                    F.MenuCadCli.PerformClick()
@@ -16,11 +17,15 @@ Public Class ListasTests
                Sub(C As Clientes)
                    Aciona(C.BtnLocalizar)
                    Assert.Equal("BIA", C.TxtNome.Text)
+                   Assert.True(Escolhida.IsDisposed)
                    Aciona(C.BtnLocalizar)
                    Assert.Equal("BIA", C.TxtNome.Text)
                    C.Close()
                End Sub,
-               Escolhe("00002"),
+               Sub(L As ListaClientes)
+                   Escolhida = L
+                   Escolhe("00002")(L)
+               End Sub,
                Sub(L As ListaClientes) Clica(L.BtnSair),
                Sub(P As Produtos)
                    Aciona(P.BtnLocalizar)
